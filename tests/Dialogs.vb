@@ -4,7 +4,7 @@
 Module Dialogs
 
     ''' <summary>
-    ''' Runs the click; each dialog it opens is handed to answer, or closed when answer is Nothing.
+    ''' Runs the click; each dialog it opens is handed to answerDialog, or closed when that is Nothing.
     ''' </summary>
     ''' <returns>The titles of the dialogs, in the order they opened.</returns>
     Function Answer(ByVal click As Action, Optional ByVal answerDialog As Action(Of Form) = Nothing) As List(Of String)
