@@ -145,7 +145,6 @@ Public Class CProgressionVI
         For i = 0 To ReceivedArray.GetUpperBound(0)
             AuxArray.Add(ReceivedArray(i))
         Next
-        i = 0
         z = ReceivedArray.GetUpperBound(0) + 1
         For i = 0 To ReceivedArray.GetUpperBound(0)
             ' Next(0, z) excludes z. Each drawn value is removed, so the result is a permutation
