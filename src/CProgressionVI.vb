@@ -3,7 +3,7 @@ Imports System
 Imports System.Math
 
 ''' <summary>
-''' Classe que contém métodos para obtenção de progessões de Fleshler and Hoffman;
+''' Classe que contém métodos para obtenção de progressões de Fleshler and Hoffman;
 ''' Catania and Reynolds para uso em análises comportamentais.
 ''' </summary>
 Public Class CProgressionVI
@@ -43,7 +43,7 @@ Public Class CProgressionVI
 
 
     ''' <summary>
-    ''' Função para cálculo da progressão de Fleshler and And Hoffman (1962), para uso em 
+    ''' Função para cálculo da progressão de Fleshler and Hoffman (1962), para uso em 
     ''' delineamentos de reforçamento em Análises Comportamentais.
     ''' </summary>
     ''' <returns>Progressão de Fleshler e Hoffman na ordem crescente de VIs</returns>
@@ -72,7 +72,7 @@ Public Class CProgressionVI
     End Function
 
     ''' <summary>
-    ''' Função para cálculo da progressão ALEATÓRIA de Fleshler and And Hoffman (1962), para 
+    ''' Função para cálculo da progressão ALEATÓRIA de Fleshler and Hoffman (1962), para 
     ''' uso em delineamentos de reforçamento em Análises Comportamentais.
     ''' </summary>
     ''' <returns>Progressão ALEATÓRIA de Fleshler e Hoffman</returns>
